@@ -40,7 +40,8 @@ Public Class FrmMain
 
     End Sub
 
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles btnCancel.Click
         Me.Close()
     End Sub
 
@@ -121,42 +122,49 @@ Public Class FrmMain
 
     End Sub
 
-    Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) _
+        Handles Me.FormClosing
         ' This releases the reader that InitReader opened in the constructor.
         EidCard1.DoneReader()
     End Sub
 
 #Region " COM Events "
 
-    Private Sub eidCard_CardActivated(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub eidCard_CardActivated(ByVal sender As Object, ByVal e As EventArgs) _
+        Handles EidCard1.CardActivated
         lblStat.Text = "Carte activée"
     End Sub
 
-    Private Sub eidCard_CardInserted(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub eidCard_CardInserted(ByVal sender As Object, ByVal e As EventArgs) _
+        Handles EidCard1.CardInserted
         lblStat.Text = "Carte inserée"
         If EidCard1.IsEIDCard() Then
             ReadData()
         End If
     End Sub
 
-    Private Sub eidCard_CardInvalid(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub eidCard_CardInvalid(ByVal sender As Object, ByVal e As EventArgs) _
+        Handles EidCard1.CardInvalid
         lblStat.Text = "Carte invalide"
     End Sub
 
-    Private Sub eidCard_CardRemoved(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub eidCard_CardRemoved(ByVal sender As Object, ByVal e As EventArgs) _
+        Handles EidCard1.CardRemoved
         lblStat.Text = "Carte rejetée"
         ' Removing the card wipes the display, so an export afterwards cannot send the removed
         ' holder's data.
         ClearData()
     End Sub
 
-    Private Sub eidCard_CardWaiting(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub eidCard_CardWaiting(ByVal sender As Object, ByVal e As EventArgs) _
+        Handles EidCard1.CardWaiting
         lblStat.Text = "Aucune carte detectée"
     End Sub
 
 #End Region
 
-    Private Sub btnOK_Click(sender As Object, e As EventArgs)
+    Private Sub btnOK_Click(sender As Object, e As EventArgs) _
+        Handles btnOK.Click
 
         Try
             InsertData()

@@ -3,10 +3,10 @@ Imports MySqlConnector
 
 Public Class ExportTests
 
-    ' The contact's stored row, or Nothing.
-    Private Shared Function Stored(code As String) As Object()
+    ' Runs the SQL on the contact of that code; returns the first row, or Nothing.
+    Private Shared Function Contact(sql As String, code As String) As Object()
         Using connection As New MySqlConnection(ConfigurationManager.ConnectionStrings("Contacts").ConnectionString),
-              command As New MySqlCommand("SELECT * FROM contact WHERE co_code = @co_code", connection)
+              command As New MySqlCommand(sql & " FROM contact WHERE co_code = @co_code", connection)
             command.Parameters.AddWithValue("@co_code", code)
             connection.Open()
             Using reader = command.ExecuteReader()
@@ -18,18 +18,9 @@ Public Class ExportTests
         End Using
     End Function
 
-    Private Shared Sub Delete(code As String)
-        Using connection As New MySqlConnection(ConfigurationManager.ConnectionStrings("Contacts").ConnectionString),
-              command As New MySqlCommand("DELETE FROM contact WHERE co_code = @co_code", connection)
-            command.Parameters.AddWithValue("@co_code", code)
-            connection.Open()
-            command.ExecuteNonQuery()
-        End Using
-    End Sub
-
     <Fact>
     Public Sub ExportStoresTheShownCardUnderTheContactsCode()
-        Delete("T001")
+        Contact("DELETE", "T001")
         Using reader As New Reader, form As New FrmMain("T001")
             Dim photo As Byte() = Nothing
             Using steps As New Steps(Function() reader.Insert("janssens"),
@@ -37,12 +28,12 @@ Public Class ExportTests
                                      Function() Steps.TextOf(form, "lblStat") = "Carte activée" AndAlso Steps.Click(form, "btnOK"),
                                      Function()
                                          photo = CType(New ImageConverter().ConvertTo(Steps.Photo(form), GetType(Byte())), Byte())
-                                         Return Stored("T001") IsNot Nothing
+                                         Return Contact("SELECT *", "T001") IsNot Nothing
                                      End Function)
                 form.ShowDialog()
                 steps.AssertDone()
             End Using
-            Dim row = Stored("T001")
+            Dim row = Contact("SELECT *", "T001")
             Assert.Equal({"T001", "", "Pieter", "Janssens", "Gent", New Date(1972, 2, 12), "72021254321", "BE", "Gent", "9000", "Veldstraat 7 bus 2"},
                          row.Take(11).ToArray())
             Assert.Equal(photo, row(11))
@@ -51,7 +42,7 @@ Public Class ExportTests
 
     <Fact>
     Public Sub ExportWithNoCardShowsTheErrorAndStoresNothing()
-        Delete("T002")
+        Contact("DELETE", "T002")
         Using reader As New Reader, form As New FrmMain("T002")
             Dim message As String = Nothing
             Using steps As New Steps(Function() Steps.Click(form, "btnOK"),
@@ -63,7 +54,7 @@ Public Class ExportTests
                 steps.AssertDone()
             End Using
             Assert.NotEmpty(message)
-            Assert.Null(Stored("T002"))
+            Assert.Null(Contact("SELECT *", "T002"))
         End Using
     End Sub
 

@@ -4,12 +4,12 @@
 Public Class Reader
     Implements IDisposable
 
-    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-    Private ReadOnly m_card As String = Path.Combine(Folder, "reader1", "card.txt")
+    Private ReadOnly m_folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly m_card As String = Path.Combine(m_folder, "reader1", "card.txt")
 
     Public Sub New()
         Directory.CreateDirectory(Path.GetDirectoryName(m_card))
-        Environment.SetEnvironmentVariable("EID_READERS", Folder)
+        Environment.SetEnvironmentVariable("EID_READERS", m_folder)
     End Sub
 
     ' Puts a card of stubs/cards in; returns True, so that it can be a step.
@@ -25,7 +25,7 @@ Public Class Reader
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Environment.SetEnvironmentVariable("EID_READERS", Nothing)
-        Directory.Delete(Folder, True)
+        Directory.Delete(m_folder, True)
     End Sub
 
 End Class

@@ -65,13 +65,19 @@ Namespace EIDNative
 
         Private ReadOnly Property CardFile As String
             Get
-                If m_reader Is Nothing Then Return Nothing
                 Return Path.Combine(m_reader, "card.txt")
             End Get
         End Property
 
+        ' A card is in the selected reader.
+        Private ReadOnly Property HasCard As Boolean
+            Get
+                Return m_reader IsNot Nothing AndAlso File.Exists(CardFile)
+            End Get
+        End Property
+
         Private Sub m_timer_Tick(sender As Object, e As EventArgs) Handles m_timer.Tick
-            Dim cardIn = CardFile IsNot Nothing AndAlso File.Exists(CardFile)
+            Dim cardIn = HasCard
             If cardIn = m_cardIn Then Return
             m_cardIn = cardIn
             If cardIn Then
@@ -90,7 +96,7 @@ Namespace EIDNative
         ' The card's Key=Value lines; empty when no card is in.
         Private Function ReadCard() As Dictionary(Of String, String)
             Dim values As New Dictionary(Of String, String)
-            If CardFile Is Nothing OrElse Not File.Exists(CardFile) Then Return values
+            If Not HasCard Then Return values
             For Each line In File.ReadAllLines(CardFile, Text.Encoding.UTF8)
                 Dim separator = line.IndexOf("="c)
                 If separator > 0 Then values(line.Substring(0, separator).Trim()) = line.Substring(separator + 1).Trim()

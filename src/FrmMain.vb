@@ -201,7 +201,8 @@ Public Class FrmMain
 
         Common.Db.AddInParameter(command, "@co_Picture", DbType.Binary, bytes)
 
-        Dim result = Common.Db.ExecuteReader(command)
+        Using result = Common.Db.ExecuteReader(command)
+        End Using
 
     End Sub
 

@@ -18,6 +18,17 @@ Public Class ExportTests
         End Using
     End Function
 
+    ' The sessions of the contacts' user besides this one, once the pools have closed their idle ones:
+    ' what is left is held by a connection that was never closed.
+    Private Shared Function OpenSessions() As Long
+        MySqlConnection.ClearAllPools()
+        Using connection As New MySqlConnection(ConfigurationManager.ConnectionStrings("Contacts").ConnectionString & ";Pooling=false"),
+              command As New MySqlCommand("SELECT COUNT(*) FROM information_schema.PROCESSLIST WHERE USER = 'eid' AND ID <> CONNECTION_ID()", connection)
+            connection.Open()
+            Return CLng(command.ExecuteScalar())
+        End Using
+    End Function
+
     <Fact>
     Public Sub ExportStoresTheShownCardUnderTheContactsCode()
         Contact("DELETE", "T001")
@@ -29,7 +40,8 @@ Public Class ExportTests
                                      Function()
                                          photo = CType(New ImageConverter().ConvertTo(Steps.Photo(form), GetType(Byte())), Byte())
                                          Return Contact("SELECT *", "T001") IsNot Nothing
-                                     End Function)
+                                     End Function,
+                                     Function() OpenSessions() = 0)
                 form.ShowDialog()
                 steps.AssertDone()
             End Using
